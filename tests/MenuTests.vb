@@ -1,0 +1,72 @@
+Imports SmartLab
+
+Public Class MenuTests
+    Inherits MainFixture
+
+    <Fact>
+    Public Sub MeasureAndToolsMenusSwitchTabsAndSetTheirDefaults()
+        Form.InductanceMenuItem.PerformClick()
+        Assert.Equal(0, Form.SSTab.SelectedIndex)
+        Assert.True(Form.Measure_L.Checked)
+        Form.CapacitanceMenuItem.PerformClick()
+        Assert.True(Form.Measure_C.Checked)
+
+        Form.FrequencyMenuItem.PerformClick()
+        Assert.Equal(1, HidDll.LastReport(1))
+        Assert.Equal(0, Form.Band.SelectedIndex)
+        Assert.Equal(1, HidDll.LastReport(4))
+
+        Form.DDSMenuItem.PerformClick()
+        Assert.Equal(2, HidDll.LastReport(1))
+        Assert.Equal(0, Form.Function_DDS.SelectedIndex)
+
+        Form.PulseGeneratorMenuItem.PerformClick()
+        Assert.Equal(3, HidDll.LastReport(1))
+        Assert.Equal("30.000", Form.Fpwm.Text)
+    End Sub
+
+    <Fact>
+    Public Sub CopyPutsTheReadingWithItsUnitOnTheClipboard()
+        HidDll.CxPF = 100
+        HidDll.FinHz = 50000
+        Eventually(Sub() Assert.StartsWith("100.0", Form.LC.Text))
+        Form.Hold_LC.Checked = True
+        Form.CopyMenuItem.PerformClick()
+        Assert.Equal(Form.LC.Text & "pF", Clipboard.GetText())
+
+        Form.SSTab.SelectedIndex = 1
+        Eventually(Sub() Assert.Equal("kHz", Form.Units_F.Text))
+        Form.Hold_F.Checked = True
+        Form.CopyMenuItem.PerformClick()
+        Assert.Equal(Form.Fd.Text & "kHz", Clipboard.GetText())
+    End Sub
+
+    <Fact>
+    Public Sub BothManualsStandBesideTheProgramAsPdfFiles()
+        Dim folder As String = IO.Path.GetDirectoryName(New Uri(GetType(Main).Assembly.CodeBase).LocalPath)
+        For Each name As String In {"Users_Manual_EN.pdf", "Users_Manual_ET.pdf"}
+            Dim head As Byte() = IO.File.ReadAllBytes(IO.Path.Combine(folder, name)).Take(5).ToArray()
+            Assert.Equal("%PDF-", Text.Encoding.ASCII.GetString(head))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheProductsNameAndVersion()
+        Using box As New About
+            box.Show(Form)
+            Assert.Equal("SmartLab", box.LabelProductName.Text)
+            Assert.Equal("Version " & GetType(Main).Assembly.GetName().Version.ToString, box.LabelVersion.Text)
+            Assert.Equal(DialogResult.OK, box.OKButton.DialogResult)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesTheWindowAndDisconnects()
+        Form.ExitMenuItem.PerformClick()
+        Assert.True(Form.IsDisposed)
+        HidDll.Unplug()
+        HidDll.Plug()
+        Pump(100)
+    End Sub
+
+End Class
