@@ -42,12 +42,26 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub BothManualsStandBesideTheProgramAsPdfFiles()
-        Dim folder As String = IO.Path.GetDirectoryName(New Uri(GetType(Main).Assembly.CodeBase).LocalPath)
-        For Each name As String In {"Users_Manual_EN.pdf", "Users_Manual_ET.pdf"}
-            Dim head As Byte() = IO.File.ReadAllBytes(IO.Path.Combine(folder, name)).Take(5).ToArray()
-            Assert.Equal("%PDF-", Text.Encoding.ASCII.GetString(head))
-        Next
+    Public Sub HelpHandsEachManualToTheDesktopsOpener()
+        Dim bin As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(bin)
+        Dim opened As String = IO.Path.Combine(bin, "opened")
+        IO.File.WriteAllText(IO.Path.Combine(bin, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$PWD/$1"" >> " & opened & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & IO.Path.Combine(bin, "xdg-open")).WaitForExit()
+        Dim path As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", bin & ":" & path)
+        Try
+            Form.EnManualMenuItem.PerformClick()
+            Eventually(Sub() Assert.Single(IO.File.ReadAllLines(opened)))
+            Form.EtManualMenuItem.PerformClick()
+            Eventually(Sub() Assert.Equal(2, IO.File.ReadAllLines(opened).Length))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+        End Try
+        Dim files As String() = IO.File.ReadAllLines(opened)
+        Assert.Equal({"Users_Manual_EN.pdf", "Users_Manual_ET.pdf"}, files.Select(Function(f) IO.Path.GetFileName(f)))
+        Assert.All(files, Sub(f) Assert.Equal("%PDF-", Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(f), 0, 5)))
+        Assert.False(Form.IsDisposed)
     End Sub
 
     <Fact>
