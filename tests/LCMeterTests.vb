@@ -64,6 +64,27 @@ Public Class LCMeterTests
     End Sub
 
     <Fact>
+    Public Sub CalibrateWithoutAnOscillationAsksForAShortAndSendsNothing()
+        HidDll.LxUH = Double.PositiveInfinity
+        Eventually(Sub() Assert.Equal("OVR", Form.LC.Text))
+        Dim told As String = Nothing
+        Dim closer As New Timer With {.Interval = 200, .Enabled = True}
+        AddHandler closer.Tick, Sub()
+                                    Dim box As Form = Application.OpenForms.Cast(Of Form).First(Function(f) f.Text = "Message")
+                                    ' Mono's message box paints its text, so it is read from the box's fields.
+                                    Dim fields = box.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                    told = String.Join("|", fields.Select(Function(field) field.GetValue(box)).OfType(Of String))
+                                    closer.Stop()
+                                    box.Close()
+                                End Sub
+        Form.Cal.PerformClick()
+        closer.Dispose()
+        Assert.Contains("Put SHORT to L", told)
+        Assert.Equal(Color.AliceBlue, Form.Cal_Indicator.BackColor)
+        Assert.Equal(0, HidDll.LastReport(2))
+    End Sub
+
+    <Fact>
     Public Sub CalibrateDoesNothingWhileUnplugged()
         HidDll.Unplug()
         Eventually(Sub() Assert.Equal(Color.OrangeRed, Form.USBConnection.BackColor))
