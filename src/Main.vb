@@ -493,6 +493,11 @@ Public Class Main
         ' Four duty counts per period count, so gen(1) = 99 allows 0..399.
         PWM_Duty_1.Maximum = gen(1) * 4 + 3
         PWM_Duty_2.Maximum = gen(1) * 4 + 3
+        ' A lower Maximum pulls a larger duty count down to it, so the duty bytes follow.
+        gen(3) = PWM_Duty_1.Value \ 4
+        gen(2) = 16 * (PWM_Duty_1.Value Mod 4) + 12
+        gen(5) = PWM_Duty_2.Value \ 4
+        gen(4) = 16 * (PWM_Duty_2.Value Mod 4) + 12
 
         'D
         ti.Text = Format(PWM_Duty_1.Value * CDbl(Presc.Text) * Tosc, "0.000")

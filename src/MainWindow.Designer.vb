@@ -655,7 +655,7 @@ Partial Class Main
         Me.PWM_Duty_2.LargeChange = 1
         Me.PWM_Duty_2.Maximum = 400
         Me.PWM_Duty_2.Name = "PWM_Duty_2"
-        Me.PWM_Duty_2.Value = 300
+        Me.PWM_Duty_2.Value = 268
         '
         'Label22
         '
@@ -862,7 +862,7 @@ Partial Class Main
         Me.PWM_Duty_1.LargeChange = 1
         Me.PWM_Duty_1.Maximum = 400
         Me.PWM_Duty_1.Name = "PWM_Duty_1"
-        Me.PWM_Duty_1.Value = 200
+        Me.PWM_Duty_1.Value = 201
         '
         'ti
         '

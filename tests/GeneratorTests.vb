@@ -57,6 +57,7 @@ Public Class GeneratorTests
     Public Sub PulseGeneratorShowsAndSendsTheTimerSettings()
         Form.SSTab.SelectedIndex = 3
         Assert.Equal({5, 99, 28, 50, 12, 67}, HidDll.LastReport.Skip(17).Take(6).Select(Function(b) CInt(b)))
+        Assert.Equal({"50.25", "67.00"}, {Form.D.Text, Form.D2.Text})
         Assert.Equal("30.000", Form.Fpwm.Text)
 
         Form.Presc.SelectedIndex = 0
@@ -76,6 +77,8 @@ Public Class GeneratorTests
         Assert.Equal(50, HidDll.LastReport(18))
         Assert.Equal(203, Form.PWM_Duty_1.Maximum)
         Assert.Equal("49.02", Form.D2.Text)
+        Scroll(Form.PWM_Frequency, 255)
+        Assert.Equal({60, 0, 60, 0}, HidDll.LastReport.Skip(19).Take(4).Select(Function(b) CInt(b)))
     End Sub
 
 End Class
