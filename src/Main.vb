@@ -130,8 +130,8 @@ Public Class Main
 
                 Ack = 777
                 BufferIn(24) = 0
-                Cal_Fz.Text = fk 'Diagnostic
-                Cal_Fk.Text = fz	'Diagnostic
+                Cal_Fz.Text = fz 'Diagnostic
+                Cal_Fk.Text = fk	'Diagnostic
                 Cal_Ce.Text = Ce	'Diagnostic
                 Cal_Ck.Text = Format(Ck, "0.00")
                 Cal_Lk.Text = Format(Lk, " 0.0000")
@@ -148,8 +148,8 @@ Public Class Main
                         fk = f
                         Ck = Ce / ((fz / fk) ^ 2 - 1)
                         Lk = 25330.3 / ((fz / 1000) ^ 2 * Ck)
-                        Cal_Fz.Text = fk 'Diagnostic
-                        Cal_Fk.Text = fz	'Diagnostic
+                        Cal_Fz.Text = fz 'Diagnostic
+                        Cal_Fk.Text = fk	'Diagnostic
                         Cal_Ck.Text = Format(Ck, "0.00")
                         Cal_Lk.Text = Format(Lk, "0.0000")
                         BufferOut(2) = 0

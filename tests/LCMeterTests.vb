@@ -45,6 +45,7 @@ Public Class LCMeterTests
     Public Sub TheBoardsStoredCoefficientsReplaceTheDefaults()
         Assert.InRange(CDbl(Shown("Cal_Ck")), 99.9, 100.1)
         Assert.InRange(CDbl(Form.Cal_Lk.Text), 9.99, 10.01)
+        Assert.True(CDbl(Shown("Cal_Fz")) > CDbl(Shown("Cal_Fk")))
     End Sub
 
     <Fact>
