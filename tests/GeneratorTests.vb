@@ -65,9 +65,9 @@ Public Class GeneratorTests
         Assert.Equal("1", Form.PWMPresc.Text)
         Assert.Equal("120.000", Form.Fpwm.Text)
 
-        Scroll(Form.PWM_Duty_1, 201)
-        Assert.Equal({28, 50}, {HidDll.LastReport(19), HidDll.LastReport(20)})
-        Assert.Equal("50.25", Form.D.Text)
+        Scroll(Form.PWM_Duty_1, 202)
+        Assert.Equal({44, 50}, {HidDll.LastReport(19), HidDll.LastReport(20)})
+        Assert.Equal("50.50", Form.D.Text)
         Scroll(Form.PWM_Duty_2, 100)
         Assert.Equal({12, 25}, {HidDll.LastReport(21), HidDll.LastReport(22)})
         Assert.Equal("25.00", Form.D2.Text)
