@@ -14,14 +14,13 @@ Public Class Main
     Dim BufferOut(BufferOutSize) As Byte
 
     Dim gen(5) As Byte
-    Dim rr2, rr1, rr3, tt, k, i As Byte         'Variables for DDS
+    Dim rr2, rr1, rr3 As Byte               'Variables for DDS
     Dim f As Double                         'Frequency Measurements
     Dim presk(5) As Byte  			          'Presk
-    Dim L, Ck, C As Double                  'Frequency Measurements
+    Dim Ck As Double                        'Frequency Measurements
     Dim fz, fk, Ce, Cx, Lk, Lx As Double	  'Calibration Coefficients
-    Dim s, tmp As String
+    Dim s As String
     Dim x As Single, Ack As Single          'DDS variables
-    Dim xx
     Dim Tx, Tk As Double                    'Varoables for temperature
     Dim Fosc As Double				              'Variable for correction of clock frequency base on temperature
     ''' <summary>
@@ -326,10 +325,7 @@ Public Class Main
 
     Private Sub SSTab_SelectedIndexChanged(ByVal eventSender As System.Object, _
     ByVal eventArgs As System.EventArgs) Handles SSTab.SelectedIndexChanged
-        Static PrevCtlIndex As Short = SSTab.SelectedIndex
-
         BufferOut(1) = Val(SSTab.SelectedIndex)
-        Dim b As Object = Val(SSTab.SelectedIndex)
         If SSTab.SelectedIndex = 1 Then
             Band.SelectedIndex = 0
             Fpresc.Text = presk(Band.SelectedIndex)
@@ -369,7 +365,6 @@ Public Class Main
             WriteToUSB()
         End If
         WriteToUSB()
-        PrevCtlIndex = SSTab.SelectedIndex
 
     End Sub
 
@@ -386,7 +381,7 @@ Public Class Main
                 WriteToUSB()
             Else
                 Timer1.Enabled = True
-                tmp = MsgBox("Put SHORT to L", , "Message")
+                MsgBox("Put SHORT to L", , "Message")
             End If
         End If
 
