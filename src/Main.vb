@@ -277,13 +277,13 @@ Public Class Main
         presk(3) = 100
         presk(4) = 238
 
-        BufferOut(1) = Val(SSTab.SelectedIndex)
+        BufferOut(1) = SSTab.SelectedIndex
 
 
         If SSTab.SelectedIndex = 1 Then
             Band.SelectedIndex = 0
             Fpresc.Text = presk(Band.SelectedIndex)
-            BufferOut(5) = Val(Band.SelectedIndex) + 10
+            BufferOut(5) = Band.SelectedIndex + 10
             WriteToUSB()
         End If
 
@@ -325,11 +325,11 @@ Public Class Main
 
     Private Sub SSTab_SelectedIndexChanged(ByVal eventSender As System.Object, _
     ByVal eventArgs As System.EventArgs) Handles SSTab.SelectedIndexChanged
-        BufferOut(1) = Val(SSTab.SelectedIndex)
+        BufferOut(1) = SSTab.SelectedIndex
         If SSTab.SelectedIndex = 1 Then
             Band.SelectedIndex = 0
             Fpresc.Text = presk(Band.SelectedIndex)
-            BufferOut(5) = Val(Band.SelectedIndex) + 10
+            BufferOut(5) = Band.SelectedIndex + 10
             WriteToUSB()
         End If
 
@@ -423,7 +423,7 @@ Public Class Main
         ' The ceiling keeps x below 2^24 so rr3 fits a byte. Assigning Fdds.Text here raises
         ' TextChanged again with the clamped text.
         If CDbl(Fdds.Text) > 500000 Then
-            Fdds.Text = Format(CDbl("500000"), "#,##0.0")
+            Fdds.Text = Format(500000, "#,##0.0")
             Units_DDS.Text = "Hz"
             x = 7689557.5
         End If
