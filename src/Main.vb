@@ -112,7 +112,7 @@ Public Class Main
             f = f + f * (0.00000025 * (27 - Tk))				'Correction of clock frequency base on temperature
             Fosc = 48000 + 48000 * (0.00000025 * (27 - Tk))
 
-            ' Coefficients are taken once per session: Ack is cleared only in Form1_Load, and byte
+            ' Coefficients are taken once per session: Ack is cleared only in Main_Load, and byte
             ' 24 must carry 163. Each is a 24-bit value, most significant byte first, divided by
             ' 1000.
             If Ack = 0 AndAlso BufferIn(24) = 163 Then  			'Calibration coefficients
@@ -253,13 +253,13 @@ Public Class Main
         End If
     End Sub
 
-    Private Sub Form1_FormClosed(ByVal sender As Object, _
+    Private Sub Main_FormClosed(ByVal sender As Object, _
     ByVal e As System.Windows.Forms.FormClosedEventArgs) _
     Handles Me.FormClosed
         HIDDLLInterface.DisconnectFromHID()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, _
+    Private Sub Main_Load(ByVal sender As System.Object, _
     ByVal e As System.EventArgs) Handles MyBase.Load
         HIDDLLInterface.ConnectToHID(Me)
         Fosc = 48000 'Nominal clock frequency
@@ -443,7 +443,7 @@ Public Class Main
 
     End Sub
 
-    Private Sub up_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles up.Click
+    Private Sub up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles up.Click
 
         Fdds.Text = Format(CDbl(Fdds.Text) + Val(Step_DDS.Text), "#,##0.0")
         Units_DDS.Text = "Hz"
@@ -453,7 +453,7 @@ Public Class Main
 
     End Sub
 
-    Private Sub down_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles down.Click
+    Private Sub down_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles down.Click
 
         Fdds.Text = Format(CDbl(Fdds.Text) - Val(Step_DDS.Text), "#,##0.0")
         Units_DDS.Text = "Hz"
